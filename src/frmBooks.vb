@@ -10,11 +10,7 @@ Public Class frmBooks
 
     Private Sub frmBooks_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.PublisherTableAdapter.Fill(Me.BooksSQLServer_version13DataSet.Publisher)
-        ' Under Mono the grid's new row takes the current position while Fill resets the list, and then
-        ' the loaded books are never shown; the grid gets its new row back once they are in.
-        Me.BooksDataGridView.AllowUserToAddRows = False
         Me.BooksTableAdapter.Fill(Me.BooksSQLServer_version13DataSet.Books)
-        Me.BooksDataGridView.AllowUserToAddRows = True
 
     End Sub
 
