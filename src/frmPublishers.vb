@@ -33,11 +33,15 @@ Public Class frmPublishers
 
     Private Sub btnCloseSave_Click(sender As Object, e As EventArgs) Handles btnCloseSave.Click
         Try
-            Me.PublisherBindingSource.EndEdit()
-            ' No call to validateItems here. If Update throws, Close is skipped and the form stays
-            ' open.
-            Me.PublisherTableAdapter.Update(Me.BooksSQLServer_version13DataSet.Publisher)
-            Me.Close()
+            ' As Save Data, validateItems must pass first. If Update throws, Close is skipped and the
+            ' form stays open.
+            If validateItems() Then
+                Me.PublisherBindingSource.EndEdit()
+                Me.PublisherTableAdapter.Update(Me.BooksSQLServer_version13DataSet.Publisher)
+                Me.Close()
+            Else
+                MessageBox.Show("Error")
+            End If
         Catch ex As Exception
             MessageBox.Show("Error" & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

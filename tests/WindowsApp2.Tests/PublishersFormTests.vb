@@ -117,6 +117,18 @@ Public Class PublishersFormTests
         Assert.True(form.Visible)
     End Sub
 
+    ' Job 4: validateItems refuses a numeric name as Save Data does: the "Error" box, nothing written,
+    ' the form stays open.
+    <Fact>
+    Public Sub CloseSaveWithAnInvalidFieldShowsErrorAndWritesNothing()
+        Type(form.txtName, "123")
+        form.btnCloseSave.PerformClick()
+
+        Assert.Equal({"Error"}, boxes.Texts)
+        Assert.True(form.Visible)
+        Assert.Equal({"First", "Second"}, Names())
+    End Sub
+
     ' Job 5
     <Fact>
     Public Sub CloseWithoutSaveWritesNothing()
