@@ -1,7 +1,6 @@
 Public Class frmPublishers
     Private Function validateItems() As Boolean
         Dim isValid As Boolean = False
-        Dim ErrorChecker As Boolean = False
         Dim ID As Integer
 
         ' Every test must pass. The phone mask "000-000-0000" is full only with all ten digits. An
