@@ -23,7 +23,6 @@ Public Class BooksFormTests
         grid.EndEdit()
     End Sub
 
-    ' Job 6
     <Fact>
     Public Sub LoadListsPublishersAndBooks()
         Assert.Equal({"First", "Second"}, form.NameListBox.Items.Cast(Of Object)().Select(Function(item) form.NameListBox.GetItemText(item)))
@@ -33,7 +32,7 @@ Public Class BooksFormTests
         Assert.Equal(2, form.BooksBindingSource.Count)
     End Sub
 
-    ' Job 7: a book added (under Mono, Add new and then Move last), one edited and one deleted in the
+    ' A book added (under Mono, Add new and then Move last), one edited and one deleted in the
     ' grid, written by Save Data.
     <Fact>
     Public Sub SaveDataWritesAddedEditedAndDeletedBooks()
@@ -49,7 +48,6 @@ Public Class BooksFormTests
         Assert.Equal({"0401140375/Edited", "0301140375/New"}, Database.Read().Books.Select(Function(b) b.ISBN & "/" & b.Title))
     End Sub
 
-    ' Job 8
     <Fact>
     Public Sub CloseClosesTheForm()
         form.btnClose.PerformClick()

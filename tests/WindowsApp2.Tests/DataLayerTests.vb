@@ -7,7 +7,7 @@ Public Class DataLayerTests
         db.Clear()
     End Sub
 
-    ' Job 9: each adapter fills its table with typed rows and writes an insert, an update and a delete.
+    ' Each adapter fills its table with typed rows and writes an insert, an update and a delete.
     <Fact>
     Public Sub EachAdapterFillsAndWritesItsTable()
         Dim ds As New BooksSQLServer_version13DataSet()

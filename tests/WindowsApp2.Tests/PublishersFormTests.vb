@@ -30,7 +30,6 @@ Public Class PublishersFormTests
         Return Database.Read().Publisher.Select(Function(p) p.Name).ToArray()
     End Function
 
-    ' Job 2
     <Fact>
     Public Sub LoadShowsTheCurrentPublisherAndTheNavigatorMovesOn()
         Assert.Equal({"1", "First", "Ann", "555-123-4567"}, {form.txtPubID.Text, form.txtName.Text, form.txtContact.Text, form.mtxtPhone.Text})
@@ -38,7 +37,7 @@ Public Class PublishersFormTests
         Assert.Equal({"2", "Second", "Bob", "555-765-4321"}, {form.txtPubID.Text, form.txtName.Text, form.txtContact.Text, form.mtxtPhone.Text})
     End Sub
 
-    ' Job 3: an edit, a delete and a new publisher, written by one Save Data.
+    ' An edit, a delete and a new publisher, written by one Save Data.
     <Fact>
     Public Sub SaveDataWritesAddedEditedAndDeletedPublishers()
         Type(form.txtName, "Edited")
@@ -55,7 +54,7 @@ Public Class PublishersFormTests
         Assert.Equal({"Edited", "New"}, Names())
     End Sub
 
-    ' Job 3: validateItems refuses each of these: the "Error" box, nothing written.
+    ' validateItems refuses each of these: the "Error" box, nothing written.
     <Theory>
     <InlineData("", "New", "Cy", "5550001111")>
     <InlineData("7a", "New", "Cy", "5550001111")>
@@ -86,7 +85,7 @@ Public Class PublishersFormTests
         Type(form.mtxtPhone, "5550001111")
     End Sub
 
-    ' Job 3: the database refuses a Pub ID that exists: "Error: " and its message.
+    ' The database refuses a Pub ID that exists: "Error: " and its message.
     <Fact>
     Public Sub SaveDataShowsTheDatabaseError()
         AddPublisherThatExists()
@@ -97,7 +96,6 @@ Public Class PublishersFormTests
         Assert.Equal({"First", "Second", "Underneath"}, Names())
     End Sub
 
-    ' Job 4
     <Fact>
     Public Sub CloseSaveWritesAndCloses()
         Type(form.txtName, "Edited")
@@ -107,7 +105,7 @@ Public Class PublishersFormTests
         Assert.Equal({"Edited", "Second"}, Names())
     End Sub
 
-    ' Job 4: a database error shows its message and the form stays open.
+    ' A database error shows its message and the form stays open.
     <Fact>
     Public Sub CloseSaveWithADatabaseErrorStaysOpen()
         AddPublisherThatExists()
@@ -117,7 +115,7 @@ Public Class PublishersFormTests
         Assert.True(form.Visible)
     End Sub
 
-    ' Job 4: validateItems refuses a numeric name as Save Data does: the "Error" box, nothing written,
+    ' validateItems refuses a numeric name as Save Data does: the "Error" box, nothing written,
     ' the form stays open.
     <Fact>
     Public Sub CloseSaveWithAnInvalidFieldShowsErrorAndWritesNothing()
@@ -129,7 +127,6 @@ Public Class PublishersFormTests
         Assert.Equal({"First", "Second"}, Names())
     End Sub
 
-    ' Job 5
     <Fact>
     Public Sub CloseWithoutSaveWritesNothing()
         Type(form.txtName, "Edited")
